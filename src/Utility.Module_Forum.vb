@@ -14,4 +14,15 @@ Module Module_Login
         Next
         Return E.ToArray
     End Function
+
+    'Servidor online quando a porta aceita uma conexão TCP em pouco tempo.
+    Public Function VerificarIP(ByVal IP As String, ByVal Porta As String) As Boolean
+        Try
+            Using cliente As New System.Net.Sockets.TcpClient
+                Return cliente.ConnectAsync(IP, CInt(Porta)).Wait(3000)
+            End Using
+        Catch ex As Exception
+            Return False
+        End Try
+    End Function
 End Module
