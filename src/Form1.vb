@@ -22,15 +22,15 @@ Public Class Form1
     Dim client As String = "client.exe"
 
     'VARIAVEIS (LINK)
-    Dim oldver As String = "http://203.0.113.10/updtest/vervelha.txt"
-    Dim weburl As String = "http://203.0.113.10/updtest/news/index.html"
-    Dim urlver As String = "http://203.0.113.10/updtest/vernova.txt"
+    Dim oldver As String = My.Settings.UpdateSite & "vervelha.txt"
+    Dim weburl As String = My.Settings.UpdateSite & "news/index.html"
+    Dim urlver As String = My.Settings.UpdateSite & "vernova.txt"
 
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         On Error Resume Next
 
-        If VerificarIP("203.0.113.11", "8888") = True Then
+        If VerificarIP(My.Settings.StatusIP, "8888") = True Then
             Status_On_Of.Text = "Online"
             Status_On_Of.ForeColor = Color.Lime
         Else
@@ -65,7 +65,7 @@ Public Class Form1
     Private Sub check()
 
         Try
-            Dim vernova As String = webclient1.DownloadString("http://203.0.113.10/updtest/vernova.txt")
+            Dim vernova As String = webclient1.DownloadString(urlver)
             Dim vglauncher As String = webclient3.DownloadString("ver.txt")
             If vernova > vglauncher Then
 
@@ -74,7 +74,7 @@ Public Class Form1
                 EnterGame.BackgroundImage = My.Resources.BTbloqueado
                 EnterGame.Enabled = False
 
-                Dim updateurl As String = "http://203.0.113.10/updtest/update/update.zip"
+                Dim updateurl As String = My.Settings.UpdateSite & "update/update.zip"
                 Dim local As String = "update.zip"
 
                 webclient2.DownloadFileAsync(New Uri(updateurl), local)

@@ -83,7 +83,7 @@ Public Class Tpoint
     Private Sub btValidarKey_Click(sender As Object, e As System.EventArgs) Handles btValidarKey.Click
         On Error Resume Next
         Dim req As WebRequest
-        req = WebRequest.Create("http://keycheck.example/conf_keys2.php")
+        req = WebRequest.Create(My.Settings.KeyCheckUrl)
         req.Method = "POST"
         Dim Datapost As String = "chave=" & TextBoxMykey.Text & "&idchave=" & idkey.Text
         Dim arr As Byte() = System.Text.Encoding.UTF8.GetBytes(Datapost)

@@ -39,6 +39,33 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://203.0.113.10/updtest/")>  _
+        Public ReadOnly Property UpdateSite() As String
+            Get
+                Return CType(Me("UpdateSite"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("203.0.113.11")>  _
+        Public ReadOnly Property StatusIP() As String
+            Get
+                Return CType(Me("StatusIP"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://keycheck.example/conf_keys2.php")>  _
+        Public ReadOnly Property KeyCheckUrl() As String
+            Get
+                Return CType(Me("KeyCheckUrl"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
