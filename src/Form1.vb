@@ -44,7 +44,7 @@ Public Class Form1
 
         If Dir("ver.txt") <> "" Then
         Else
-            webclient4.DownloadFileAsync(New System.Uri(oldver), "ver.txt")
+            webclient4.DownloadFile(New System.Uri(oldver), "ver.txt")
         End If
 
         versaos.Text = webclient1.DownloadString(urlver)
