@@ -145,7 +145,6 @@ Partial Class Form1
         Me.MenuStrip1.BackColor = System.Drawing.Color.DarkGray
         Me.MenuStrip1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
         Me.MenuStrip1.Dock = System.Windows.Forms.DockStyle.None
-        Me.MenuStrip1.GripStyle = System.Windows.Forms.ToolStripGripStyle.Visible
         Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuPlayerToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(486, 15)
         Me.MenuStrip1.Name = "MenuStrip1"
@@ -153,7 +152,6 @@ Partial Class Form1
         Me.MenuStrip1.Size = New System.Drawing.Size(113, 24)
         Me.MenuStrip1.TabIndex = 23
         Me.MenuStrip1.Text = "MenuStrip1"
-        Me.MenuStrip1.Visible = False
         '
         'MenuPlayerToolStripMenuItem
         '

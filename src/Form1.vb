@@ -347,7 +347,7 @@ Public Class Form1
         On Error Resume Next
 
         If newForm = True Then
-
+            My.Forms.Tpoint.Show()
         Else
 
 

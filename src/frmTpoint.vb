@@ -60,7 +60,7 @@ Public Class Tpoint
     '================================================================================
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         On Error Resume Next
-        Dim chave As String = ""
+        Dim chave As String = "0123456789"
         Dim random As Random = New Random()
         Dim builder As StringBuilder = New StringBuilder()
         Dim i As Integer
