@@ -3,9 +3,7 @@ Module Module_Login
         Dim E As New List(Of HtmlElement)
         For i = 0 To Source.All.Count - 1
             Try
-                ' Matches the whole class string only, so an element with classes "a b" never
-                ' matches "a".
-                If Source.All(i).GetAttribute("className") = ClassName Then
+                If Source.All(i).GetAttribute("className").Split(" "c).Contains(ClassName) Then
                     E.Add(Source.All(i))
                 End If
             Catch ex As Exception
