@@ -50,6 +50,7 @@ Public Class Form1
         versaos.Text = webclient1.DownloadString(urlver)
 
         Call noopen()
+        If IsDisposed Then Exit Sub
         Call transparencia()
         Call check()
 
@@ -67,7 +68,7 @@ Public Class Form1
         Try
             Dim vernova As String = webclient1.DownloadString(urlver)
             Dim vglauncher As String = webclient3.DownloadString("ver.txt")
-            If vernova > vglauncher Then
+            If New Version(vernova) > New Version(vglauncher) Then
 
                 AtivaEventos()
 
@@ -84,7 +85,6 @@ Public Class Form1
             End If
 
         Catch
-            Call Extrai()
             MessageBox.Show("Não foi possível fazer a atualização. Link do patch não foi localizado")
             Exit Sub
         End Try
@@ -114,9 +114,9 @@ Public Class Form1
 
         Dim convert As Double = e.BytesReceived / 1024 'convert kb\s
         If convert < 1024 Then
-            Status_Name.Text = String.Format("Downloading Files {0:0.00} KB", convert / 1024) & " de " & String.Format("{0:0.00} MB ", totalbyte / 1024) & Progressbar1.Value & "%"
+            Status_Name.Text = String.Format("Downloading Files {0:0.00} KB", convert) & " de " & String.Format("{0:0.00} MB ", totalbyte / 1024) & Progressbar1.Value & "%"
         Else
-            Status_Name.Text = String.Format("Downloading Files {0:0.00} KB", convert / 1024) & " de " & String.Format("{0:0.00} MB ", totalbyte / 1024) & Progressbar1.Value & "%"
+            Status_Name.Text = String.Format("Downloading Files {0:0.00} MB", convert / 1024) & " de " & String.Format("{0:0.00} MB ", totalbyte / 1024) & Progressbar1.Value & "%"
         End If
 
     End Sub
@@ -144,6 +144,10 @@ Public Class Form1
 
     Private Sub webclient2_DownloadFileCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs) Handles webclient2.DownloadFileCompleted
         On Error Resume Next
+        If e.Error IsNot Nothing OrElse e.Cancelled Then
+            MessageBox.Show("Não foi possível fazer a atualização. Link do patch não foi localizado")
+            Exit Sub
+        End If
         Status_Name.ForeColor = Color.White
         Status_Name.Text = "Verificando arquivos..."
         Call Extrai()
@@ -241,7 +245,7 @@ Public Class Form1
 
         Progressbar1.Value = e.ProgressPercentage
 
-        Progressbar1.Maximum = e.ProgressPercentage
+        Progressbar1.Maximum = 100
         Progressbar2.Value = e.ProgressPercentage
 
     End Sub

@@ -15,6 +15,12 @@ Public Class LauncherTests
                 Assert.True(main.EnterGame.Enabled)
             End Sub)
         Assert.Empty(Boxes)
+        Run(Sub(site)
+                site.Files("/updtest/vernova.txt") = Text.Encoding.UTF8.GetBytes("1.10")
+                File.WriteAllText("ver.txt", "1.9")
+                Launcher()
+                Assert.True(WaitFor(Function() site.Asked("/updtest/update/update.zip")))
+            End Sub)
     End Sub
 
     <Fact>
@@ -44,8 +50,25 @@ Public Class LauncherTests
     Sub ReportsTheFailedUpdateWhenTheSiteHasNoNewestVersion()
         Run(Sub(site)
                 site.Files.Remove("/updtest/vernova.txt")
+                Global.LauncherUpdate.My.MySettings.Default("StatusIP") = "127.0.0.2"
                 File.WriteAllText("ver.txt", "1.0")
-                Launcher()
+                Dim main As Form1 = Launcher()
+                Assert.NotEqual("Atualizado com sucesso!", main.Status_Name.Text)
+                Assert.False(main.EnterGame.Enabled)
+            End Sub)
+        Assert.Equal({"Não foi possível fazer a atualização. Link do patch não foi localizado"}, Boxes)
+    End Sub
+
+    <Fact>
+    Sub ReportsTheFailedDownloadAndKeepsPlayBlocked()
+        Run(Sub(site)
+                site.Files.Remove("/updtest/update/update.zip")
+                File.WriteAllText("ver.txt", "1.0")
+                Dim main As Form1 = Launcher()
+                Assert.True(WaitFor(Function() Boxes.Count > 0))
+                Assert.NotEqual("Atualizado com sucesso!", main.Status_Name.Text)
+                Assert.False(main.EnterGame.Enabled)
+                Assert.Equal("1.0", main.versaop.Text)
             End Sub)
         Assert.Equal({"Não foi possível fazer a atualização. Link do patch não foi localizado"}, Boxes)
     End Sub
