@@ -94,7 +94,7 @@ Public Class Form1
 
         On Error Resume Next
         AddHandler download.DownloadProgressChanged, AddressOf download_DownloadProgressChanged
-        AddHandler download.DownloadFileCompleted, AddressOf download_DownloadPFileCompleted
+        AddHandler download.DownloadFileCompleted, AddressOf download_DownloadFileCompleted
 
     End Sub
 
@@ -122,7 +122,7 @@ Public Class Form1
     End Sub
 
 
-    Private Sub download_DownloadPFileCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs) Handles webclient2.DownloadFileCompleted
+    Private Sub download_DownloadFileCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs) Handles webclient2.DownloadFileCompleted
         On Error Resume Next
 
     End Sub
@@ -290,7 +290,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub PictureBox1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ForumPictureBox1.MouseDown
+    Private Sub ForumPictureBox1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ForumPictureBox1.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Left Then
             IsFormBeingDragged = True
 
@@ -300,7 +300,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub PictureBox1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ForumPictureBox1.MouseMove
+    Private Sub ForumPictureBox1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ForumPictureBox1.MouseMove
         If IsFormBeingDragged Then
             Dim newpoint As New Point()
             newpoint.X = Me.Location.X + (e.X - MouseDwnX)
@@ -311,7 +311,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub PictureBox1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ForumPictureBox1.MouseUp
+    Private Sub ForumPictureBox1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ForumPictureBox1.MouseUp
         If e.Button = System.Windows.Forms.MouseButtons.Left Then
             IsFormBeingDragged = False
         End If
@@ -322,17 +322,17 @@ Public Class Form1
         Me.WindowState = FormWindowState.Minimized
     End Sub
 
-    Private Sub Minimizar_Click_2(ByVal sender As Object, ByVal e As System.EventArgs) Handles Minimizar.Click
+    Private Sub Minimizar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Minimizar.Click
         On Error Resume Next
         Me.WindowState = FormWindowState.Minimized
     End Sub
 
-    Private Sub Fechar_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles Fechar.Click
+    Private Sub Fechar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Fechar.Click
         On Error Resume Next
         Application.Exit()
     End Sub
 
-    Private Sub PictureBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnterGame.Click
+    Private Sub EnterGame_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnterGame.Click
         Try
             Dim arg As String = "ur;name=teste;ip=" & ipserver & ";port=" & porta
             Process.Start(client, arg)

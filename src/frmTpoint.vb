@@ -41,7 +41,7 @@ Public Class Tpoint
 
     '//Bellow is the code above moves the form with a mouse.
     '================================================================================
-    Private Sub Form1_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
+    Private Sub Tpoint_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
         On Error Resume Next
         Select Case e.Button
             Case MouseButtons.Left
@@ -58,7 +58,7 @@ Public Class Tpoint
 
     '================================================================================
     '================================================================================
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Tpoint_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         On Error Resume Next
         Dim chave As String = "0123456789"
         Dim random As Random = New Random()
@@ -123,7 +123,7 @@ Public Class Tpoint
         resp.Close()
     End Sub
     '====================================================================================
-    Private Sub btObterKey_Click_1(sender As Object, e As EventArgs) Handles btObterKey.Click
+    Private Sub btObterKey_Click(sender As Object, e As EventArgs) Handles btObterKey.Click
         On Error Resume Next
         Process.Start(getKey)
     End Sub
