@@ -105,9 +105,7 @@ Public Class Form1
 
         Progressbar1.Value = e.ProgressPercentage
 
-        Dim bytesln As Double = Double.Parse(e.BytesReceived.ToString())
-        Dim totalbyte As Double = Double.Parse(e.TotalBytesToReceive.ToString())
-        Dim percentageln As Double = bytesln / totalbyte * 100
+        Dim totalbyte As Double = e.TotalBytesToReceive
 
         'conversão
         totalbyte = totalbyte / 1024

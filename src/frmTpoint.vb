@@ -65,15 +65,13 @@ Public Class Tpoint
         Dim builder As StringBuilder = New StringBuilder()
         Dim i As Integer
         For i = 1 To 10
-            Dim randressList As Integer = random.Next(0, 9)
-            builder.Append(chave.Substring(randressList, 1))
+            Dim randomIndex As Integer = random.Next(0, 9)
+            builder.Append(chave.Substring(randomIndex, 1))
         Next
 
         idkey.Text = builder.ToString
         getKey = "http://streamvoyage.com/2r27" & (builder.ToString)
-        Dim charLenth As String = (idkey.Text)
-        Dim charCount As Integer = charLenth.Count
-        If charCount = 0 Then
+        If idkey.Text.Length = 0 Then
         Else
             getKey = "http://streamvoyage.com/2r27" & (builder.ToString)
         End If
