@@ -30,7 +30,7 @@ Public Class Form1
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         On Error Resume Next
 
-        If VerificarIP(My.Settings.StatusIP, "8888") = True Then
+        If VerificarIP(My.Settings.StatusIP, porta) = True Then
             Status_On_Of.Text = "Online"
             Status_On_Of.ForeColor = Color.Lime
         Else
